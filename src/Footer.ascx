@@ -1,0 +1,2 @@
+<%@ Control Language="vb" Inherits="SAXT.Footer" %>
+<hr /><p>SAXT</p>

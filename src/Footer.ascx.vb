@@ -1,0 +1,3 @@
+Public Class Footer
+    Inherits System.Web.UI.UserControl
+End Class

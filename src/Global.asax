@@ -1,0 +1,1 @@
+<%@ Application Inherits="SAXT.Global_asax" Language="vb" %>

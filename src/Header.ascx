@@ -1,0 +1,2 @@
+<%@ Control Language="vb" Inherits="SAXT.Header" %>
+<h1>SAXT</h1>

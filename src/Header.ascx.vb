@@ -1,0 +1,3 @@
+Public Class Header
+    Inherits System.Web.UI.UserControl
+End Class
