@@ -15,8 +15,8 @@ Public Class Global_asax
     End Sub
 
     Sub Application_PostAcquireRequestState(ByVal sender As Object, ByVal e As EventArgs)
-        Dim coll As Collection = CType(Application("Sessions"), Collection)
         If Context.Session IsNot Nothing Then
+            Dim coll As Collection = CType(Application("Sessions"), Collection)
             CType(coll(Session.SessionID), SessionState).m_LastDateTime = Now
         End If
     End Sub
