@@ -24,7 +24,7 @@ Partial Class userlist
         ' Application("Sessions") must hold a Collection whose items are all SessionState, or the
         ' loop throws.
         For Each state In coll
-            ' Rows are built as raw HTML, so the name and repository fields are HTML-encoded
+            ' Rows are built as raw HTML, so the name and encyclopedia fields are HTML-encoded
             ' before insertion.
             str = str & "<TR><TD>" _
             & Utilities.sGetStateString(state.m_State) _
